@@ -227,7 +227,7 @@ g1:                 ProgressBar2.BringToFront()
 
         Next
 
-        Dim read As New ScrapReader(_lst, "upublish.txt")
+        Me.ScrapReader = New ScrapReader(_lst, "upublish.txt")
         ScrapReader.ReadFields()
 
         cb_Search.Items.Add("Arts-and-humanities")

@@ -179,6 +179,9 @@ Partial Public Class web_booster
 #End Region
 
 #Region "Declarations"
+    Dim database() As String
+    Dim read_file_keyword As IO.StreamReader
+    Dim ScrapReader As ScrapReader
 
 #End Region
 
