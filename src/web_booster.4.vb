@@ -33,7 +33,7 @@ Partial Public Class web_booster
                 Exit Sub
             End If
             If Not System.IO.Directory.Exists(Generated_Pages_Path & "\images") Then MkDir(Generated_Pages_Path & "\images")
-            FileCopy("icons\" & logo_file, Generated_Pages_Path & "\images\" & "logo." & logo_file.Substring(6, 3))
+            FileCopy(Path.Combine("icons", logo_file), Generated_Pages_Path & "\images\" & "logo" & Path.GetExtension(logo_file))
             FileCopy(template_path & "\img01.gif", Generated_Pages_Path & "\images\" & "img01.gif")
             FileCopy(template_path & "\img02.gif", Generated_Pages_Path & "\images\" & "img02.gif")
             FileCopy(template_path & "\img03.gif", Generated_Pages_Path & "\images\" & "img03.gif")
@@ -106,7 +106,7 @@ Partial Public Class web_booster
 
             hash_EMail = getMd5Hash(txt_login.Text.Trim.ToLower)
             hash_password = getMd5Hash(Txt_password.Text.Trim)
-            Dim ECredits As String = Encrypt((CREDITS - keywords_num).ToString, "ENCRYPTION_KEY_PLACEHOLDER", False)
+            Dim ECredits As String = Encrypt((CREDITS - keywords_num).ToString, "YOUR-24-CHAR-KEY-HERE-00", False)
             Dim crypt_num As String = (CREDITS - keywords_num).ToString.Length
             Credit_update_req &= ("?para1=" & hash_EMail)
             Credit_update_req &= ("&para2=" & hash_password)
@@ -188,7 +188,7 @@ Partial Public Class web_booster
                 Dim d As Date = Now()
                 Dim t As Double = (d.ToOADate * 1000000)
                 Randomize(CType(Mid(t.ToString, 5, 6), Integer))
-                Dim R As Integer = (Int(Rnd() * descrip_num) + 1)
+                Dim R As Integer = Int(Rnd() * descrip_num)
                 Dim Title As String = (" " & oTitles(R))
                 Dim Summary As String = (" " & oSummary(R))
                 Dim Description As String = (" " & oDescription(R))
@@ -223,7 +223,7 @@ Partial Public Class web_booster
                 file_contents = file_contents.Replace("$$article_summary$$", Summary)
                 file_contents = file_contents.Replace("$$article_body$$", Description)
                 file_contents = file_contents.Replace("$$article_author$$", Author)
-                file_contents = file_contents.Replace("$$logo$$", "logo." & logo_file.Substring(6, 3))
+                file_contents = file_contents.Replace("$$logo$$", "logo" & Path.GetExtension(logo_file))
                 FilePut(keyword_file, file_contents, 1)
                 FileClose(keyword_file)
 
@@ -342,7 +342,7 @@ Partial Public Class web_booster
         oKeywords = keywords.ToArray(GetType(String))
         If Is_Demo = True Then
             RandomizeArray(oKeywords)
-            ReDim Preserve oKeywords(74)
+            ReDim Preserve oKeywords(Math.Min(oKeywords.Length, 75) - 1)
             MsgBox("Selected keywords were limited to only 75 keywords in demo version")
         End If
         keywords_num = oKeywords.Length
@@ -382,6 +382,7 @@ Partial Public Class web_booster
         If stop_app = True Then
             Exit Sub
         End If
+        descrip_num = oDescription.Length
         lb_message.Text = (oDescription.Length.ToString & " Description loaded")
         Application.DoEvents()
         Threading.Thread.Sleep(1000)
