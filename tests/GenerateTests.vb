@@ -121,6 +121,7 @@ Public Class GenerateTests
                 Handle(form, "Automateit_Click")
                 Assert.Equal("Go and browse your generated webpages at " & CStr(Field(form, "Generated_Pages_Path")), Messages.Last())
                 Assert.Equal(96, Field(form, "CREDITS"))
+                Assert.Equal(3, Field(form, "descrip_num"))
             End Using
         Finally
             SetPaid(False)
