@@ -361,10 +361,10 @@ Partial Public Class web_booster
         Application.DoEvents()
         Threading.Thread.Sleep(1000)
 
-        ReDim oTitles(DataGridView5.Rows.Count - 2)
-        ReDim oSummary(DataGridView5.Rows.Count - 2)
-        ReDim oDescription(DataGridView5.Rows.Count - 2)
-        ReDim oAuthors(DataGridView5.Rows.Count - 2)
+        ReDim oTitles(Math.Max(DataGridView5.Rows.Count, 1) - 2)
+        ReDim oSummary(Math.Max(DataGridView5.Rows.Count, 1) - 2)
+        ReDim oDescription(Math.Max(DataGridView5.Rows.Count, 1) - 2)
+        ReDim oAuthors(Math.Max(DataGridView5.Rows.Count, 1) - 2)
         If oTitles.Length = 0 Then
             MsgBox("No articles were retrieved")
             Reset_Generating_Pages()

@@ -166,7 +166,7 @@ Public Class GenerateTests
             Assert.Same(form.tb_list, form.TabControl1.SelectedTab)
         End Using
         Using form As web_booster = Ready(100, {"red car"})
-            form.DataGridView5.Rows.Clear()
+            form.DataGridView5.Columns.Clear()
             Handle(form, "Automateit_Click")
             Assert.Equal("No articles were retrieved", Messages.Last())
             Assert.Same(form.tb_Articles, form.TabControl1.SelectedTab)
