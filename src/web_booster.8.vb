@@ -335,8 +335,8 @@ Partial Public Class web_booster
 
     Private Sub Lk_opendir_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lk_opendir.LinkClicked
 
-        ' This opens whatever Generated_Pages_Path holds, which was set only by the folder dialog.
-        System.Diagnostics.Process.Start("explorer.exe", """" & Generated_Pages_Path & """")
+        ' The folder dialog's path ends in "\", which would escape the closing quote, so it is trimmed.
+        System.Diagnostics.Process.Start("explorer.exe", """" & Generated_Pages_Path.TrimEnd("\"c) & """")
     End Sub
 
     Private Sub rb_logo0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_logo0.CheckedChanged

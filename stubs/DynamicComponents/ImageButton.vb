@@ -41,7 +41,7 @@ Namespace DynamicComponents
             AddHandler button.MouseEnter, Sub() button.BackgroundImage = overPicture
             AddHandler button.MouseLeave, Sub() button.BackgroundImage = outPicture
             AddHandler button.MouseDown, Sub() button.BackgroundImage = pressedPicture
-            AddHandler button.MouseUp, Sub() button.BackgroundImage = If(button.ClientRectangle.Contains(button.PointToClient(Control.MousePosition)), overPicture, outPicture)
+            AddHandler button.MouseUp, Sub() If Not button.IsDisposed Then button.BackgroundImage = If(button.ClientRectangle.Contains(button.PointToClient(Control.MousePosition)), overPicture, outPicture)
         End Sub
 
     End Class
