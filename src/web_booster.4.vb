@@ -338,7 +338,7 @@ Partial Public Class web_booster
             TabControl1.SelectedTab = tb_list
             Exit Sub
         End If
-        keywords(keywords.Count - 1) = txtSearch.Text.Trim
+        keywords(keywords.Count - 1) = txtSearch.Text.Trim.Split("/"c)(0)
         oKeywords = keywords.ToArray(GetType(String))
         If Is_Demo = True Then
             RandomizeArray(oKeywords)

@@ -53,37 +53,69 @@ Public Class GenerateTests
     <Fact>
     Public Sub ChosenFolderBecomesTheOutputFolder()
         Using form As web_booster = Open()
-            Watch = Sub()
-                        Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Browse For Folder")
-                        If dialog IsNot Nothing Then DirectCast(dialog.Controls.Cast(Of Control)().First(Function(c) c.Text = "OK"), Button).PerformClick()
-                    End Sub
-            Handle(form, "btn_savefolder_Click")
+            ChooseFolder(form)
             Dim documents As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             Assert.Equal(documents, form.tb_folderpath.Text)
             Assert.Equal(documents & "\", Field(form, "Generated_Pages_Path"))
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Clicks OK in the folder dialog, which opens on the documents folder, after choosing the
+    ''' folder of that name in it where one is named.
+    ''' </summary>
+    Private Shared Sub ChooseFolder(ByVal form As web_booster, Optional ByVal name As String = Nothing)
+        Watch = Sub()
+                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Browse For Folder")
+                    If dialog Is Nothing Then Return
+                    If name IsNot Nothing Then
+                        Dim tree As TreeView = dialog.Controls.OfType(Of TreeView)().First()
+                        tree.SelectedNode.Expand()
+                        tree.SelectedNode = tree.SelectedNode.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = name)
+                    End If
+                    DirectCast(dialog.Controls.Cast(Of Control)().First(Function(c) c.Text = "OK"), Button).PerformClick()
+                End Sub
+        Handle(form, "btn_savefolder_Click")
+        Watch = Nothing
+    End Sub
+
     <Fact>
-    Public Sub BrowseHandsTheOutputFolderToTheExplorer()
+    Public Sub BrowseHandsTheDefaultAndTheChosenFolderToTheExplorer()
         Dim log As String = Path.GetFullPath("explorer.log")
         File.Delete(log)
         Environment.SetEnvironmentVariable("EXPLORER_LOG", log)
-        Using form As web_booster = Open()
-            Directory.CreateDirectory(Pages)
-            File.WriteAllText(Path.Combine(Pages, "browse-me.htm"), "")
-            Handle(form, "Lk_opendir_LinkClicked")
-            For wait As Integer = 1 To 50
-                If File.Exists(log) AndAlso File.ReadAllText(log).Contains("browse-me.htm") Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.Contains("browse-me.htm", File.ReadAllText(log))
-        End Using
+        Dim chosen As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "my site")
+        Directory.CreateDirectory(chosen)
+        File.WriteAllText(Path.Combine(chosen, "chosen.htm"), "")
+        Directory.CreateDirectory(Pages)
+        File.WriteAllText(Path.Combine(Pages, "browse-me.htm"), "")
+        Try
+            Using form As web_booster = Open()
+                Handle(form, "Lk_opendir_LinkClicked")
+                Listed(log, "browse-me.htm")
+                ChooseFolder(form, "my site")
+                Handle(form, "Lk_opendir_LinkClicked")
+                Listed(log, "chosen.htm")
+            End Using
+        Finally
+            Directory.Delete(chosen, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Waits for the explorer stand-in to list the file.
+    ''' </summary>
+    Private Shared Sub Listed(ByVal log As String, ByVal file As String)
+        For wait As Integer = 1 To 50
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains(file) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Contains(file, IO.File.ReadAllText(log))
     End Sub
 
     ''' <summary>
     ''' Leaves the form logged in with the keywords ticked, three articles retrieved and a valid
-    ''' Adsense id, ready to generate; the output folder is gone.
+    ''' Adsense id, ready to generate, with the search term that Load chose; the output folder is gone.
     ''' </summary>
     Private Shared Function Ready(ByVal credits As Integer, ByVal keywords As IEnumerable(Of String)) As web_booster
         If Directory.Exists(Pages) Then Directory.Delete(Pages, True)
@@ -100,7 +132,6 @@ Public Class GenerateTests
             form.DataGridView5.Rows.Add("Title" & i, "Summary" & i, "Body" & i, "Author" & i)
         Next
         form.tb_publisherid.Text = "pub1234567890123"
-        form.txtSearch.Text = "green tea"
         Return form
     End Function
 
@@ -135,13 +166,17 @@ Public Class GenerateTests
         Assert.Contains("100.htm", File.ReadAllText(Path.Combine(Pages, "index.htm")))
 
         Dim pagesByFolder As String() = Directory.GetFiles(Pages, "*.htm", SearchOption.AllDirectories).Select(Function(f) Path.GetFileName(Path.GetDirectoryName(f)) & "/" & Path.GetFileName(f)).OrderBy(Function(f) f).ToArray()
-        Assert.Equal({"_/7_wonders.htm", "b/blue_boat.htm", "g/green_tea.htm", "r/red_car.htm", "webpages/100.htm", "webpages/index.htm"}, pagesByFolder)
+        Assert.Equal({"_/7_wonders.htm", "a/Arts-and-humanities.htm", "b/blue_boat.htm", "r/red_car.htm", "webpages/100.htm", "webpages/index.htm"}, pagesByFolder)
         Dim page As String = File.ReadAllText(Path.Combine(Pages, "r", "red_car.htm"))
         Assert.DoesNotContain("$$", page)
         For Each part As String In {"<title>red car - My Website</title>", "http://www.vendor.example", "pub-pub1234567890123", "../images/logo.gif", "<li><a href=""../r/red_car.htm"">red car</a></li>"}
             Assert.Contains(part, page)
         Next
         Assert.Matches("<h2> Title[012]</h2>[\s\S]*Summary[012][\s\S]*Body[012][\s\S]*Author[012]", page)
+        ' The last keyword is the search term the form chose at Load, as its category's name.
+        Dim category As String = File.ReadAllText(Path.Combine(Pages, "a", "Arts-and-humanities.htm"))
+        Assert.DoesNotContain("$$", category)
+        Assert.Contains("<title>Arts-and-humanities - My Website</title>", category)
     End Sub
 
     <Fact>
