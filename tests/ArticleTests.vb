@@ -25,4 +25,21 @@ Public Class ArticleTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RetrieveArticlesFetchesTheSearchPagesAndStartsTheScrape()
+        Using form As web_booster = Open()
+            form.txtSearch.Text = "yoga"
+            form.nStart.Value = 3
+            form.nEnd.Value = 5
+            Handle(form, "btnStartScrap_Click")
+            Dim scraping As Boolean = form.Timer3.Enabled
+            form.Timer3.Enabled = False
+            Assert.Equal({"http://www.upublish.info/Category/yoga/3", "http://www.upublish.info/Category/yoga/4", "http://www.upublish.info/Category/yoga/5"},
+                         form.ListBox1.Items.Cast(Of String)())
+            Assert.Equal({"Title", "Summary", "Article", "Author"}, form.DataGridView5.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+            Assert.Equal("Initializing...", form.btnStartScrap.Text)
+            Assert.True(scraping)
+        End Using
+    End Sub
+
 End Class

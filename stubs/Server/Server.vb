@@ -1,7 +1,8 @@
 ' Stand-in for the vendor's servers: the licence server (which always refuses a log-in), the
 ' keyword-database catalogue and downloads, the credits (billing) server, the account sign-up
-' service, and the version and chat lists. The program keeps its own addresses; http_proxy points
-' them here. Its answers come from the request, the files under files\ and what it was told before.
+' service, and the version and chat lists; and the article directory the program reads its
+' articles from. The program keeps its own addresses; http_proxy points them here. Its answers
+' come from the request, the files under files\ and what it was told before.
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Net
@@ -66,11 +67,45 @@ Module Server
         End Select
         If url.Host = "license-server.example" AndAlso url.AbsolutePath.StartsWith("/database/") Then
             Return File.ReadAllText(Path.Combine(Files, url.AbsolutePath.Substring(1)))
+        ElseIf url.Host = "www.upublish.info" AndAlso url.AbsolutePath.StartsWith("/Category/") Then
+            Return Category(Uri.UnescapeDataString(url.AbsolutePath.Substring(10)))
+        ElseIf url.Host = "www.upublish.info" AndAlso url.AbsolutePath.StartsWith("/Article/") Then
+            Dim name As String = url.AbsolutePath.Substring(9)
+            Return ArticlesPage({New KeyValuePair(Of String, String())(name, File.ReadAllLines(Path.Combine(Files, "articles", name & ".txt")))})
         ElseIf url.AbsolutePath = "/paid" Then
             Paid = (url.Query = "?yes")
             Return Paid.ToString()
         End If
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The articles of a category, asked for as "<name>/<id>" as the program's category list
+    ''' gives it, or else those whose text holds the term, two to a page; a "/<page>" after it picks
+    ''' the page. Each file in files\articles holds the category, title, author and summary on its
+    ''' first four lines and the body below them.
+    ''' </summary>
+    Private Function Category(ByVal request As String) As String
+        Dim articles = Directory.GetFiles(Path.Combine(Files, "articles")).OrderBy(Function(f) f).ToDictionary(Function(f) Path.GetFileNameWithoutExtension(f), Function(f) File.ReadAllLines(f))
+        Dim topic As String = articles.Values.Select(Function(a) a(0)).FirstOrDefault(Function(c) (request & "/").StartsWith(c & "/"))
+        Dim term As String = If(topic, If(request.Contains("/"), request.Substring(0, request.LastIndexOf("/"c)), request))
+        Dim page As Integer = If(request.Length > term.Length, CInt(Val(request.Substring(term.Length + 1))), 1)
+        Dim found = articles.Where(Function(a) If(topic Is Nothing, String.Join(" ", a.Value.Skip(1)).IndexOf(term, StringComparison.OrdinalIgnoreCase) >= 0, a.Value(0) = topic))
+        Return ArticlesPage(found.Skip((page - 1) * 2).Take(2))
+    End Function
+
+    ''' <summary>
+    ''' A page with each article, by name, in the markup that the program's upublish.txt reads.
+    ''' </summary>
+    Private Function ArticlesPage(ByVal articles As IEnumerable(Of KeyValuePair(Of String, String()))) As String
+        Dim page As New StringBuilder("<html><body>" & vbLf)
+        For Each article As KeyValuePair(Of String, String()) In articles
+            page.Append("<div class=article><h1><a href=""http://www.upublish.info/Article/" & article.Key & """>" & article.Value(1) & "</a></h1>" & vbLf &
+                        "<p class=summary>" & article.Value(3) & "</p>" & vbLf &
+                        "<div class=body>" & String.Join(vbLf, article.Value.Skip(4)) & "</div>" & vbLf &
+                        "<span class=author>" & article.Value(2) & "</span></div><!-- article -->" & vbLf)
+        Next
+        Return page.Append("</body></html>").ToString()
     End Function
 
     ''' <summary>
