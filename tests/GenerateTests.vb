@@ -40,13 +40,22 @@ Public Class GenerateTests
     ''' Picks the file in the logo dialog, as a user types its name and clicks Open.
     ''' </summary>
     Private Shared Sub Pick(ByVal form As web_booster, ByVal picture As String)
+        InDialog(form, "btn_selecticon_Click", "Logos Open File Dialog",
+                 Sub(dialog)
+                     dialog.Controls.Cast(Of Control)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = picture
+                     DirectCast(dialog.Controls.Cast(Of Control)().First(Function(c) c.Text = "Open"), Button).PerformClick()
+                 End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the handler, and answers the dialog of that title with the action once it is open.
+    ''' </summary>
+    Private Shared Sub InDialog(ByVal form As web_booster, ByVal handler As String, ByVal title As String, ByVal answer As Action(Of Form))
         Watch = Sub()
-                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Logos Open File Dialog")
-                    If dialog Is Nothing Then Return
-                    dialog.Controls.Cast(Of Control)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = picture
-                    DirectCast(dialog.Controls.Cast(Of Control)().First(Function(c) c.Text = "Open"), Button).PerformClick()
+                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = title)
+                    If dialog IsNot Nothing Then answer(dialog)
                 End Sub
-        Handle(form, "btn_selecticon_Click")
+        Handle(form, handler)
         Watch = Nothing
     End Sub
 
@@ -65,18 +74,15 @@ Public Class GenerateTests
     ''' folder of that name in it where one is named.
     ''' </summary>
     Private Shared Sub ChooseFolder(ByVal form As web_booster, Optional ByVal name As String = Nothing)
-        Watch = Sub()
-                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Browse For Folder")
-                    If dialog Is Nothing Then Return
-                    If name IsNot Nothing Then
-                        Dim tree As TreeView = dialog.Controls.OfType(Of TreeView)().First()
-                        tree.SelectedNode.Expand()
-                        tree.SelectedNode = tree.SelectedNode.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = name)
-                    End If
-                    DirectCast(dialog.Controls.Cast(Of Control)().First(Function(c) c.Text = "OK"), Button).PerformClick()
-                End Sub
-        Handle(form, "btn_savefolder_Click")
-        Watch = Nothing
+        InDialog(form, "btn_savefolder_Click", "Browse For Folder",
+                 Sub(dialog)
+                     If name IsNot Nothing Then
+                         Dim tree As TreeView = dialog.Controls.OfType(Of TreeView)().First()
+                         tree.SelectedNode.Expand()
+                         tree.SelectedNode = tree.SelectedNode.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = name)
+                     End If
+                     DirectCast(dialog.Controls.Cast(Of Control)().First(Function(c) c.Text = "OK"), Button).PerformClick()
+                 End Sub)
     End Sub
 
     <Fact>
