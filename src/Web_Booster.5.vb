@@ -176,7 +176,7 @@ g1:                 ProgressBar2.BringToFront()
 
         Me.Text = "Web Booster Version " + myversion.Major.ToString + "." + myversion.Minor.ToString + "   Build " + myversion.Build.ToString + "     Powered by GarvoLin Software, Inc."
         Dim files As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath + "\Skins", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
-        For I As Integer = 1 To files.Count - 1
+        For I As Integer = 0 To files.Count - 1
             cb_theme.Items.Add(Path.GetFileName(files(I)))
         Next
 
@@ -217,6 +217,7 @@ g1:                 ProgressBar2.BringToFront()
             While Not sr.ReadLine() Is Nothing
                 X += 1
             End While
+            sr.Close()
 
             Dim rowIndex As Integer = DataGridView1.Rows.Add()
             DataGridView1.Rows(rowIndex).Cells(0).Value = F.Name  'Database Name
@@ -428,15 +429,17 @@ g1:                 ProgressBar2.BringToFront()
             Application.DoEvents()
             If Not CBool(mystop) Then
                 download_index += 3
-                If Not File.Exists(Application.StartupPath + "\database\" & str(I)) Then
+                ' Only the name's last part is used, so the file stays in the database folder.
+                Dim file_name As String = Path.GetFileName(str(I).Replace("\", "/"))
+                If Not File.Exists(Application.StartupPath + "\database\" & file_name) Then
                     Dim rowIndex As Integer = DataGridView1.Rows.Add()
                     lb_progress.Text = "Downloading " & str(I) + " Keywords Database File"
                     html = GetPageHTML("http://license-server.example/database/" & str(I))
                     Application.DoEvents()
-                    SW = New StreamWriter(Application.StartupPath + "\database\" & str(I))
+                    SW = New StreamWriter(Application.StartupPath + "\database\" & file_name)
                     SW.Write(html.ToString)
                     SW.Close()
-                    DataGridView1.Rows(rowIndex).Cells(0).Value = str(I)
+                    DataGridView1.Rows(rowIndex).Cells(0).Value = file_name
                     DataGridView1.Rows(rowIndex).Cells(1).Value = str(I + 1)
                     DataGridView1.Rows(rowIndex).Cells(2).Value = (CInt(CInt(str(I + 2)) / 1024)).ToString + " k"
                     DataGridView1.Rows(rowIndex).Cells(3).Value = "100"

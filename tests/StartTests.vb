@@ -6,7 +6,7 @@ Public Class StartTests
         File.WriteAllLines("database/start.kdf", {"one", "two", "three"})
         Using form As web_booster = Open()
             Dim skins() As String = Directory.GetFiles("Skins").Select(Function(f) Path.GetFileName(f)).ToArray()
-            Assert.Equal(skins.Length - 1, form.cb_theme.Items.Count)
+            Assert.Equal(skins.Length, form.cb_theme.Items.Count)
             Assert.Subset(skins.ToHashSet(), form.cb_theme.Items.Cast(Of String)().ToHashSet())
 
             Dim row As DataGridViewRow = form.DataGridView1.Rows(0)
