@@ -79,7 +79,7 @@ Partial Public Class web_booster
 
             eob = False
 
-            DataGridView5.Rows.Clear()
+            DataGridView3.Rows.Clear()
 
 
         ElseIf (btn_retrieve2.Tag = "stop") Then
@@ -172,6 +172,7 @@ Partial Public Class web_booster
 
                 End If
             End While
+            read_file_keyword.Close()
 
         Next
 
@@ -600,6 +601,7 @@ WMIerror:
         Catch ex As Exception
             MsgBox(TypeName(element) & vbCrLf & totalKeywords)
             Close()
+            Return
         End Try
 
         parseNext()

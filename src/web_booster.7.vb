@@ -550,9 +550,9 @@ Partial Public Class web_booster
         Next
 
         m_keywordscount = wb.Document.GetElementById("gwt-debug-aw-paging-count")
-        ' The total is taken from the last three characters of the paging text. For example, "1 -
-        ' 50 of 800" gives 800.
-        Me.ProgressBar13.Maximum = CInt(m_keywordscount.InnerText.Substring(m_keywordscount.InnerText.Length - 3, 3))
+        ' The total is the text after " of " in the paging text. For example, "1 - 50 of 800"
+        ' gives 800.
+        Me.ProgressBar13.Maximum = CInt(m_keywordscount.InnerText.Substring(m_keywordscount.InnerText.IndexOf(" of ") + 4))
         ' For example, 3 keywords give a maximum of 2400.
         Me.ProgressBar12.Maximum = m_keywords.Count * 800
         wb.Document.GetElementById("gwt-debug-aw-paging-list-box").SetAttribute("selectedIndex", "0")
@@ -574,6 +574,15 @@ Partial Public Class web_booster
                 ' after initialisation.
                 btn_crawl.Enabled = False
                 Me.Init_Parse()
+                ' Init_Parse starts Timer2 only when the crawl begins; else the button is ready
+                ' to start again.
+                If Not Timer2.Enabled Then
+                    btn_crawl.Tag = "start"
+                    btn_crawl.Text = "Start Crawling"
+                    btn_crawl.ForeColor = Color.Black
+                    btn_crawl.Enabled = True
+                    Exit Sub
+                End If
                 btn_crawl.Text = "Stop Crawling"
                 btn_crawl.Enabled = True
                 btn_select_all.Enabled = True

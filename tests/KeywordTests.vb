@@ -82,6 +82,11 @@ Public Class KeywordTests
             Assert.Equal({True, True, True}, Cells(form.DataGridView3, 1))
             Handle(form, "Button17_Click")
             Assert.Equal({False, False, False}, Cells(form.DataGridView3, 1))
+
+            ' Retrieving again lists the keywords afresh.
+            Handle(form, "Button16_Click_1")
+            Assert.Equal({"blue car", "green tea", "red car"}, Cells(form.DataGridView3, 0).Cast(Of String)().OrderBy(Function(k) k))
+            Assert.Equal("You have 3 keywords", form.lb_msg.Text)
         End Using
     End Sub
 
@@ -99,7 +104,9 @@ Public Class KeywordTests
 
             Handle(form, "btn_crawl_Click")
             Assert.Equal({"Please add one or more keywords to crawl", "You are not browsing"}, Messages)
-            Assert.Equal("Stop Crawling", form.btn_crawl.Text)
+            Assert.Equal("Start Crawling", form.btn_crawl.Text)
+            Assert.Equal("start", form.btn_crawl.Tag)
+            Assert.True(form.btn_crawl.Enabled)
         End Using
     End Sub
 
