@@ -30,12 +30,15 @@ Public Class chat_form
         Wb4.Navigate("http://www.chat-host.example/chat/client.php?locale=en")
         Timer4.Enabled = False
         Dim myelement As HtmlElement = chat_document.GetElementById("sndmessagelnk")
-        ' Polls about every 500 ms until the message link exists. DoEvents lets DocumentCompleted
-        ' replace chat_document during the wait.
-        Do While myelement Is Nothing
+        ' Polls about every 500 ms, for up to 30 s, until the message link exists. DoEvents lets
+        ' DocumentCompleted replace chat_document during the wait.
+        Dim polls As Integer = 0
+        Do While myelement Is Nothing And polls < 60
             someWait(5)
             myelement = chat_document.GetElementById("sndmessagelnk")
+            polls += 1
         Loop
+        If myelement Is Nothing Then Return
         Dim uname As HtmlElement = chat_document.GetElementById("uname")
         myelement.InvokeMember("click")
         Return

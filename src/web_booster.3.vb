@@ -61,6 +61,8 @@ ErrHandler:
     Private Sub Create_Index_Content(ByVal MyFileName As String, ByVal page_contents As String)
         Dim x As Integer
         x = FreeFile()
+        ' Binary mode keeps an existing file's length, so an older page is removed first.
+        File.Delete(MyFileName)
         FileOpen(x, MyFileName, OpenMode.Binary)
 
         Dim read_template As New IO.StreamReader("templates\sub_index.tpl")
@@ -86,6 +88,7 @@ ErrHandler:
             Loop
 
         End If
+        read_template.Close()
         index_template = index_file_Template
         ' page_contents is inserted first, so any $$main_keyword$$ or $$publisher_id$$ text inside
         ' it is replaced too.

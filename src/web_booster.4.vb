@@ -197,6 +197,7 @@ Partial Public Class web_booster
 
                 keyword_folder = oLetters(j)
                 keyword_file = FreeFile()
+                File.Delete(Generated_Pages_Path & "\" & keyword_folder & "\" & PutDash(keyword) & ".htm")
                 FileOpen(keyword_file, Generated_Pages_Path & "\" & keyword_folder & "\" & PutDash(keyword) & ".htm", OpenMode.Binary)
                 '*******************************Generate_footer        
                 html_footter = ""

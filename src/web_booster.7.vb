@@ -83,7 +83,7 @@ Partial Public Class web_booster
                             End If
 
                             If url.Contains("http://www.upublish.info/Article/") Then
-                                If Not ListBox1.Items.Contains(url) Then
+                                If Not ListBox1.Items.Contains(url.Replace("&amp;", "&")) Then
                                     ' Encoded ampersands are decoded before the link is stored, so
                                     ' the stored link matches a normal query string.
                                     If url.Contains("&amp;") Then
@@ -97,7 +97,7 @@ Partial Public Class web_booster
                                     ' The page number is read from the text after the last "/". A
                                     ' tail that cannot be converted throws, and the empty Catch
                                     ' skips that link.
-                                    curPage = CInt(url.Substring(url.LastIndexOf("/")))
+                                    curPage = CInt(url.Substring(url.LastIndexOf("/") + 1))
                                     ' Only search-result pages up to the current start page are
                                     ' kept.
                                     If curPage <= nStart.Value Then
@@ -175,6 +175,10 @@ Partial Public Class web_booster
                     ' _lst holds the block start at item 0 and the block end at the last item. The
                     ' fields lie between them, so two or fewer items means no fields.
                     If (_lst.Count <= 2) Then
+                        Timer3.Enabled = False
+                        btnStartScrap.Text = "Retrieve Articles"
+                        btnStartScrap.Tag = "start"
+                        btnStartScrap.Enabled = True
                         MessageBox.Show("No field defined, or Block Start or Block End not defined")
                         Exit Sub
                     End If
@@ -207,10 +211,10 @@ Partial Public Class web_booster
                             If (indexStartValue > indexEndValue) Then Exit While
 
                             ' When the start marker is not found, IndexOf returns -1, which leaves
-                            ' indexStartValue at the marker length minus one (a 6-character marker
-                            ' gives 5). That case, or a missing end marker, ends the scrape of
-                            ' this page.
-                            If (indexStartValue = sfield.StartValue.Length - 1 Or indexEndValue = -1) Then Exit While
+                            ' indexStartValue at the stripped marker's length minus one (a
+                            ' 6-character marker gives 5). That case, or a missing end marker, ends
+                            ' the scrape of this page.
+                            If (indexStartValue = sfield.StartValue.Replace(vbCr, "").Replace(vbLf, "").Replace("""", "").Replace(vbTab, "").Length - 1 Or indexEndValue = -1) Then Exit While
                             If (indexStart > indexStartValue Or indexEndValue > indexEnd) And sfield.InBlock Then Exit While
 
                             Dim cellValue As String = html.Substring(indexStartValue, indexEndValue - indexStartValue).Trim()
@@ -239,6 +243,9 @@ Partial Public Class web_booster
                             End If
 
                         Next
+                        ' With no field inside the block, the next block search begins after
+                        ' this block.
+                        If scrapStart <= indexStart Then scrapStart = indexEnd
                         ' Rows are added while the count is at most articles_num. With 10, the
                         ' eleventh row is still added before retrieval stops.
                         If (DataGridView5.Rows.Count <= articles_num) Then
@@ -267,19 +274,23 @@ Partial Public Class web_booster
             End Try
             ' When the last listed link has been visited, the next search page is loaded. Setting
             ' nStart and nEnd to the same page makes btnAdd list only that page's URL.
-            If (k_article >= ListBox1.Items.Count - 1) Then
-                k_article = 0
-                cur_page += 1
-                nStart.Value = cur_page
-                nEnd.Value = cur_page
-                Me.Btn_search_Click(sender, e)
-                Me.btnAdd_Click(sender, e)
-                Me.Navigate(ListBox1.Items.Item(0))
-            Else
-                k_article += 1
-                ListBox1.SelectedIndex = k_article
-                Me.Navigate(ListBox1.Items.Item(k_article))
-            End If
+            Try
+                If (k_article >= ListBox1.Items.Count - 1) Then
+                    k_article = 0
+                    cur_page += 1
+                    nStart.Value = cur_page
+                    nEnd.Value = cur_page
+                    Me.Btn_search_Click(sender, e)
+                    Me.btnAdd_Click(sender, e)
+                    Me.Navigate(ListBox1.Items.Item(0))
+                Else
+                    k_article += 1
+                    ListBox1.SelectedIndex = k_article
+                    Me.Navigate(ListBox1.Items.Item(k_article))
+                End If
+            Catch ex As Exception
+                Me.status.Text = ex.Message
+            End Try
 
         End If
     End Sub
@@ -294,6 +305,7 @@ Partial Public Class web_booster
                     k_article = 0
                 End If
             Catch ex As Exception
+                Me.status.Text = ex.Message
             End Try
         End If
     End Sub
@@ -322,6 +334,7 @@ Partial Public Class web_booster
             ' Setting DocumentText loads asynchronously, so Timer3 sees the page only once
             ' ReadyState is Complete again.
             wb3.DocumentText = reader.ReadToEnd()
+            response.Close()
         Else
             isJavaScript = True
             wb3.Navigate(str)
@@ -350,9 +363,15 @@ Partial Public Class web_booster
             Me.btnAdd_Click(sender, e)
             If _lst.Count = 0 Then
                 MessageBox.Show("Scrap Fields is Empty")
+                btnStartScrap.Text = "Retrieve Articles"
+                btnStartScrap.Tag = "start"
+                btnStartScrap.Enabled = True
                 Return
             ElseIf Me.ListBox1.Items.Count = 0 Then
                 MessageBox.Show("Web Pages not Listed.")
+                btnStartScrap.Text = "Retrieve Articles"
+                btnStartScrap.Tag = "start"
+                btnStartScrap.Enabled = True
                 Return
             End If
 
