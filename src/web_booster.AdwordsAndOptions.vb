@@ -11,7 +11,7 @@ Partial Public Class web_booster
         Scrap
     End Enum
 
-    Private Sub lk_adowrds_login_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lk_adwords_login.LinkClicked
+    Private Sub lk_adwords_login_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lk_adwords_login.LinkClicked
         Dim loginflag As Boolean
         Dim useremail, password As HtmlElement
         Dim signinButton As HtmlElement
@@ -172,7 +172,7 @@ Partial Public Class web_booster
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim path As String
         path = "C:\Program Files\Yahoo!\Messenger\YahooMessenger.exe"
         ' The messenger starts only if it exists at this fixed install path. Otherwise the user is
@@ -185,7 +185,7 @@ Partial Public Class web_booster
         End If
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Dim path As String
         path = "C:\Program Files\Google\Google Talk\googletalk.exe"
         If (File.Exists(path)) Then
@@ -196,7 +196,7 @@ Partial Public Class web_booster
         End If
 
     End Sub
-    Private Sub LinkLabel4_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         Dim path As String
         path = "C:\Program Files\Messenger\msmsgs.exe"
         If (File.Exists(path)) Then
@@ -208,11 +208,11 @@ Partial Public Class web_booster
 
     End Sub
 
-    Private Sub LinkLabel5_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         System.Diagnostics.Process.Start("mailto:" & "sales@vendor.example")
     End Sub
 
-    Private Sub LinkLabel6_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
         System.Diagnostics.Process.Start("mailto:" & "support@vendor.example")
     End Sub
 
@@ -233,7 +233,7 @@ Partial Public Class web_booster
 
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         System.Diagnostics.Process.Start("http://vendor.example/Subscription.html")
     End Sub
 
@@ -549,7 +549,7 @@ Partial Public Class web_booster
 
     Private Sub Txt_password_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_password.KeyUp
         If e.KeyCode = Keys.Enter Then
-            LinkLabel1_LinkClicked(Nothing, Nothing)
+            lk_login_LinkClicked(Nothing, Nothing)
 
         End If
     End Sub
@@ -558,7 +558,7 @@ Partial Public Class web_booster
         If e.KeyCode = Keys.Enter Then
             ' The handler ignores sender and e, so passing Nothing is enough to run the login from
             ' the Enter key.
-            lk_adowrds_login_LinkClicked(Nothing, Nothing)
+            lk_adwords_login_LinkClicked(Nothing, Nothing)
 
         End If
     End Sub

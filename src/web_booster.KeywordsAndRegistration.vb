@@ -13,7 +13,7 @@ Imports System.Threading
 Partial Public Class web_booster
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_retrieve2.Click
+    Private Sub btn_retrieve2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_retrieve2.Click
         Dim msg_tbox As String
 
         Dim i, k As Integer
@@ -189,7 +189,7 @@ Partial Public Class web_booster
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_select.Click
+    Private Sub btn_select_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_select.Click
         Dim i As Integer
 
         If (btn_select.Text = "Select all Keywords") Then
@@ -215,7 +215,7 @@ Partial Public Class web_booster
 
     End Sub
 
-    Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim url_byprice As New System.Uri("http://www.keywordtools.example/moneybooster.html", UriKind.Absolute)
         Dim url_main As New System.Uri("http://www.keywordtools.example/index.html", UriKind.Absolute)
         Static retrieve_counter As Int64 = 0

@@ -16,7 +16,7 @@ Public Partial Class web_booster
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lk_login.LinkClicked
+    Private Sub lk_login_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lk_login.LinkClicked
         lk_login.Enabled = False
         Dim html As String = ""
         Dim url As String = "http://www.license-server.example/verify.php"

@@ -7,7 +7,7 @@ Partial Public Class web_booster
 
     Private WithEvents cur_document As System.Windows.Forms.HtmlDocument
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_exit.Click
+    Private Sub btn_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_exit.Click
         Me.Close()
 
     End Sub

@@ -105,7 +105,7 @@ Public Class AccountTests
     Private Sub LogInWith(ByVal form As web_booster, ByVal mail As String, ByVal password As String)
         form.txt_login.Text = mail
         form.Txt_password.Text = password
-        Handle(form, "LinkLabel1_LinkClicked")
+        Handle(form, "lk_login_LinkClicked")
     End Sub
 
     <Fact>
@@ -116,7 +116,7 @@ Public Class AccountTests
             form.lb_credits.Text = "500"
             form.txt_login.Text = "ann@example.com"
             form.Txt_password.Text = "secret"
-            Handle(form, "LinkLabel1_LinkClicked")
+            Handle(form, "lk_login_LinkClicked")
             Assert.Equal({"Log out succeeded"}, Messages)
             Assert.Equal("Log in", form.lk_login.Text)
             Assert.Equal({"tb_login", "tb_buy"}, EnabledTabs(form))

@@ -66,25 +66,25 @@ Public Class KeywordTests
         End Using
         Using form As web_booster = Open()
             LogIn(form, 100)
-            Handle(form, "Button16_Click_1")
+            Handle(form, "btn_retrieve2_Click")
             Assert.Equal({"No keywords database was selected"}, Messages)
             Assert.Same(form.tb_keywords, form.TabControl1.SelectedTab)
 
             For Each row As DataGridViewRow In form.DataGridView1.Rows
                 row.Cells(4).Value = CStr(row.Cells(0).Value) <> "unticked.kdf"
             Next
-            Handle(form, "Button16_Click_1")
+            Handle(form, "btn_retrieve2_Click")
             Assert.Equal({"blue car", "green tea", "red car"}, Cells(form.DataGridView3, 0).Cast(Of String)().OrderBy(Function(k) k))
             Assert.Equal("You have 3 keywords", form.lb_msg.Text)
             Assert.Equal("Retrieve Keywords List", form.btn_retrieve2.Text)
 
-            Handle(form, "Button17_Click")
+            Handle(form, "btn_select_Click")
             Assert.Equal({True, True, True}, Cells(form.DataGridView3, 1))
-            Handle(form, "Button17_Click")
+            Handle(form, "btn_select_Click")
             Assert.Equal({False, False, False}, Cells(form.DataGridView3, 1))
 
             ' Retrieving again lists the keywords afresh.
-            Handle(form, "Button16_Click_1")
+            Handle(form, "btn_retrieve2_Click")
             Assert.Equal({"blue car", "green tea", "red car"}, Cells(form.DataGridView3, 0).Cast(Of String)().OrderBy(Function(k) k))
             Assert.Equal("You have 3 keywords", form.lb_msg.Text)
         End Using
@@ -117,7 +117,7 @@ Public Class KeywordTests
             For Each account In {({"", "pw"}), ({"ann@example", "pw"}), ({"ann@example.com", ""}), ({"ann@example.com", "pw"})}
                 form.txt_email.Text = account(0)
                 form.txt_pass.Text = account(1)
-                Handle(form, "lk_adowrds_login_LinkClicked")
+                Handle(form, "lk_adwords_login_LinkClicked")
             Next
             Assert.Equal({"Please enter your Adwords e-mail", "Please enter valid E-mail", "Please enter your Adwords password", "Unexpected User Login Error."}, Messages)
             Assert.True(form.lk_adwords_login.Enabled)

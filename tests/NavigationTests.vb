@@ -57,7 +57,7 @@ Public Class NavigationTests
     <Fact>
     Public Sub MessengerThatIsNotInstalledIsLeftToTheUser()
         Using form As web_booster = Open()
-            Handle(form, "LinkLabel1_LinkClicked_1")
+            Handle(form, "LinkLabel1_LinkClicked")
             Assert.Equal({"You should launch Yahoo Messenger manually"}, Messages)
         End Using
     End Sub

@@ -34,7 +34,7 @@ Public Class StartTests
     <Fact>
     Public Sub ExitClosesTheProgram()
         Dim form As web_booster = Open()
-        Handle(form, "Button1_Click")
+        Handle(form, "btn_exit_Click")
         Assert.True(form.IsDisposed)
         Assert.DoesNotContain(form, Application.OpenForms.Cast(Of Form)())
     End Sub
