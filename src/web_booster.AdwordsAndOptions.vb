@@ -530,13 +530,13 @@ Partial Public Class web_booster
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Dim chaturl As String
-        Dim status As String
+        Dim chat_list As String
         chaturl = "http://www.vendor.example/chatlist.txt"
-        status = GetPageHTML(chaturl)
+        chat_list = GetPageHTML(chaturl)
         ' This is a substring match on the customer id. An id that is empty after Trim matches any
         ' response, because Contains("") is True. A new chat_form opens on every tick that
         ' matches.
-        If status.Contains(lb_custid.Text.Trim) Then
+        If chat_list.Contains(lb_custid.Text.Trim) Then
             Dim f As chat_form = New chat_form()
             f.Show()
 
@@ -578,14 +578,14 @@ Partial Public Class web_booster
                 ' 1 is " Version=a.b.c.d", which becomes "a.b.c.d" after the replace and trim.
                 data = Reflection.Assembly.GetExecutingAssembly.FullName.Split(",")
 
-                Dim p1 As String = Trim(data(1).Replace("Version=", ""))
-                Dim p2 As String = "http://www.vendor.example/version.txt"
+                Dim this_version As String = Trim(data(1).Replace("Version=", ""))
+                Dim version_url As String = "http://www.vendor.example/version.txt"
 
-                Dim p3 As String
-                p3 = GetPageHTML(p2)
+                Dim latest_version As String
+                latest_version = GetPageHTML(version_url)
                 ' This is a plain string comparison, not version ordering. Any difference from the
                 ' downloaded text, older or newer, shows the notice.
-                If Not p1 = p3 Then
+                If Not this_version = latest_version Then
                     msgForm.Text = "Update Notification"
                     msgForm.lb_message.Text = "New version with new features and fixed bugs is available to download"
                     msgForm.Nav_URL = "www.vendor.example/download/web_booster.exe"

@@ -530,14 +530,14 @@ Partial Public Class web_booster
                 End If
             End If
         Next
-        Dim m_CountryHours As HtmlElement = wb.Document.GetElementById("gwt-debug-commonAdvancedOptions-countrySelector")
-        m_CountryHours.SetAttribute("value", "US")
+        Dim countrySelector As HtmlElement = wb.Document.GetElementById("gwt-debug-commonAdvancedOptions-countrySelector")
+        countrySelector.SetAttribute("value", "US")
         ' Setting the value does not run the page's change handler, so onchange is fired
         ' explicitly.
         wb.Document.GetElementById("gwt-debug-commonAdvancedOptions-countrySelector").InvokeMember("fireEvent", New Object() {"onchange"})
 
-        Dim m_LanguageHours As HtmlElement = wb.Document.GetElementById("gwt-debug-commonAdvancedOptions-languageSelector")
-        m_LanguageHours.SetAttribute("value", "en")
+        Dim languageSelector As HtmlElement = wb.Document.GetElementById("gwt-debug-commonAdvancedOptions-languageSelector")
+        languageSelector.SetAttribute("value", "en")
         wb.Document.GetElementById("gwt-debug-commonAdvancedOptions-languageSelector").InvokeMember("fireEvent", New Object() {"onchange"})
 
         If (start <> "") Then
@@ -561,8 +561,8 @@ Partial Public Class web_booster
             Exit Sub
         End If
 
-        Dim m_imgs As HtmlElementCollection = wb.Document.GetElementsByTagName("img")
-        For Each item As HtmlElement In m_imgs
+        Dim images As HtmlElementCollection = wb.Document.GetElementsByTagName("img")
+        For Each item As HtmlElement In images
             If item.GetAttribute("className") = "aw-pagination-loading" Then
                 Me.m_imgLoading = item
             End If

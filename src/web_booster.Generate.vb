@@ -272,9 +272,9 @@ Partial Public Class web_booster
                 oDirectory.Item(first_letter) = first_letter
                 If first_letter <> old_index Then j = 0
                 oLetters(i) = first_letter
-                Dim thousand As Double = Math.Floor(j / 1000000)
-                If thousand <> 0 Then
-                    oLetters(i) &= ("_" & thousand.ToString)
+                Dim millions As Double = Math.Floor(j / 1000000)
+                If millions <> 0 Then
+                    oLetters(i) &= ("_" & millions.ToString)
                 End If
                 old_index = first_letter
                 ProgressBar1.PerformStep()

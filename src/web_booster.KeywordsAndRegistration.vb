@@ -14,7 +14,7 @@ Partial Public Class web_booster
     Inherits System.Windows.Forms.Form
 
     Private Sub btn_retrieve2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_retrieve2.Click
-        Dim msg_tbox As String
+        Dim encrypted_line As String
 
         Dim i, k As Integer
 
@@ -23,9 +23,6 @@ Partial Public Class web_booster
         k = 0
 
         Dim u As Integer
-        Dim database_arry() As String
-
-        database_arry = New String(3) {}
 
         Static stop_retrieve As Boolean = False
         Static keyword_counter As Integer = 0
@@ -122,48 +119,48 @@ Partial Public Class web_booster
             read_file_keyword = New StreamReader(Application.StartupPath & "\database\" & database(keywordsfile))
 
             If (stop_retrieve = False) Then
-                Dim totlaline As Integer
-                totlaline = 0
+                Dim total_lines As Integer
+                total_lines = 0
 
                 While (read_file_keyword.ReadLine Is Nothing = False)
-                    totlaline += 1
+                    total_lines += 1
                 End While
 
                 ProgressBar5.Value = keyword_counter3
-                ProgressBar5.Maximum = totlaline
+                ProgressBar5.Maximum = total_lines
 
                 read_file_keyword.Close()
                 read_file_keyword = New StreamReader(Application.StartupPath & "\database\" & database(keywordsfile))
 
                 For u = 1 To keyword_counter4
-                    msg_tbox = read_file_keyword.ReadLine()
+                    encrypted_line = read_file_keyword.ReadLine()
                 Next
             End If
 
-            While (msg_tbox <> Nothing And stop_retrieve = False)
+            While (encrypted_line <> Nothing And stop_retrieve = False)
 
                 Application.DoEvents()
 
 
                 ProgressBar5.PerformStep()
                 ProgressBar7.PerformStep()
-                If (msg_tbox <> Nothing) Then
+                If (encrypted_line <> Nothing) Then
                     Dim row_index As Integer
                     row_index = DataGridView3.Rows.Add
 
 
-                    Dim temp_msg As String = Decrypt((msg_tbox), "YOUR-24-CHAR-KEY-HERE-00", False)
+                    Dim keyword As String = Decrypt(encrypted_line, "YOUR-24-CHAR-KEY-HERE-00", False)
 
-                    DataGridView3.Rows(row_index).Cells(0).Value = temp_msg
+                    DataGridView3.Rows(row_index).Cells(0).Value = keyword
                     DataGridView3.Rows(row_index).Cells(1).Value = False
                     lb_msg.Text = keyword_counter3.ToString & " Keywords were retrieved from database " & database(keywordsfile)
                     keyword_counter3 = keyword_counter3 + 1
                     keyword_counter4 = keyword_counter4 + 1
                 End If
-                msg_tbox = read_file_keyword.ReadLine()
+                encrypted_line = read_file_keyword.ReadLine()
 
 
-                If (msg_tbox Is Nothing And stop_retrieve = False) Then
+                If (encrypted_line Is Nothing And stop_retrieve = False) Then
 
                     eob = True
 
@@ -255,23 +252,23 @@ Partial Public Class web_booster
 
     Private Sub btn_submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_submit.Click
         lk_register.Enabled = False
-        Dim path_reg As String
-        Dim path_mail As String
+        Dim hash_password As String
+        Dim mail_reply As String
         Dim url_http_register As String = "http://www.keywordtools.example/register.php"
         Dim url_http_sendmail As String = "http://www.keywordtools.example/sendmail.php"
         Dim url_http_senderror As String = "http://www.keywordtools.example/senderror.php"
 
-        Dim replay As String
+        Dim reply As String
         Dim encemail As String = Encrypt(txt_regemail.Text.Trim.ToLower, "YOUR-24-CHAR-KEY-HERE-00", False)
-        path_reg = getMd5Hash(txt_regpass.Text.Trim)
-        Dim path_reg2 As String = Encrypt(txt_regpass.Text.Trim(), "YOUR-24-CHAR-KEY-HERE-00", False)
-        Dim path_reg01 As String = Encrypt(txt_regname.Text.Trim(), "YOUR-24-CHAR-KEY-HERE-00", False)
+        hash_password = getMd5Hash(txt_regpass.Text.Trim)
+        Dim encpassword As String = Encrypt(txt_regpass.Text.Trim(), "YOUR-24-CHAR-KEY-HERE-00", False)
+        Dim encname As String = Encrypt(txt_regname.Text.Trim(), "YOUR-24-CHAR-KEY-HERE-00", False)
         url_http_register = url_http_register & ("?para1=" & encemail)
         url_http_register = url_http_register & ("&para2=" & txt_regemail.Text.Trim().Length.ToString())
-        url_http_register = url_http_register & ("&para3=" & path_reg)
+        url_http_register = url_http_register & ("&para3=" & hash_password)
         url_http_register = url_http_register & ("&para4=" & txt_regname.Text.Trim().Length.ToString())
-        url_http_register = url_http_register & ("&para5=" & path_reg01)
-        url_http_register = url_http_register & ("&para6=" & path_reg2)
+        url_http_register = url_http_register & ("&para5=" & encname)
+        url_http_register = url_http_register & ("&para6=" & encpassword)
         url_http_register = url_http_register & ("&para7=" & txt_regpass.Text.Trim().Length.ToString())
 
         Dim cpu_id As String = GetCPUId()
@@ -280,7 +277,7 @@ Partial Public Class web_booster
             url_http_senderror = url_http_senderror & ("&para2=" & txt_regemail.Text.Trim().Length.ToString())
             url_http_senderror = url_http_senderror & ("&para3=" & "WMI ERROR - Can not read CPUID")
 
-            replay = GetPageHTML(url_http_senderror)
+            reply = GetPageHTML(url_http_senderror)
             lk_register.Enabled = True
             Dim frm_msg As New MSG_Form
             frm_msg.Text = "Security Issue"
@@ -331,15 +328,15 @@ Partial Public Class web_booster
         End If
 
 
-        replay = GetPageHTML(url_http_register).Trim
+        reply = GetPageHTML(url_http_register).Trim
 
-        If replay.Trim = "Exist" Then
+        If reply.Trim = "Exist" Then
             MsgBox("Registered E-mail. Please try another one")
             lk_register.Enabled = True
             Exit Sub
-        ElseIf replay.Contains("SameUser") Then
-            Dim replay_response() As String = replay.Split("#")
-            MsgBox("Our database shows that you have registered with us using e-mail " & replay_response(1))
+        ElseIf reply.Contains("SameUser") Then
+            Dim reply_parts() As String = reply.Split("#")
+            MsgBox("Our database shows that you have registered with us using e-mail " & reply_parts(1))
             lk_register.Enabled = True
             Exit Sub
         End If
@@ -347,10 +344,10 @@ Partial Public Class web_booster
 
         url_http_sendmail = url_http_sendmail & ("?para1=" & encemail)
         url_http_sendmail = url_http_sendmail & ("&para2=" & txt_regemail.Text.Trim().Length.ToString())
-        url_http_sendmail = url_http_sendmail & ("&para3=" & replay)
+        url_http_sendmail = url_http_sendmail & ("&para3=" & reply)
 
 
-        path_mail = GetPageHTML(url_http_sendmail)
+        mail_reply = GetPageHTML(url_http_sendmail)
 
         MsgBox("Please check your E-mail to activate your account")
         lk_register.Enabled = True
@@ -555,27 +552,27 @@ WMIerror:
         pos = 0
         totalKeywords = 0
 
-        Dim limit As String = m_keywordscount.InnerText
-        Dim lowerLimit As Int32 = 0
-        Dim upperLimit As Int32 = 0
+        Dim pagingText As String = m_keywordscount.InnerText
+        Dim lastRow As Int32 = 0
+        Dim currentRow As Int32 = 0
 
         lStatus.Text = m_keywordscount.InnerText
 
-        pos = limit.IndexOf(" - ")
+        pos = pagingText.IndexOf(" - ")
 
         If pos > -1 Then
-            upperLimit = Convert.ToInt32(limit.Substring(0, pos))
+            currentRow = Convert.ToInt32(pagingText.Substring(0, pos))
             pos += 3
-            nextPos = limit.IndexOf(" of ", pos)
+            nextPos = pagingText.IndexOf(" of ", pos)
             If nextPos > -1 Then
-                lowerLimit = Convert.ToInt32(limit.Substring(pos, nextPos - pos))
+                lastRow = Convert.ToInt32(pagingText.Substring(pos, nextPos - pos))
             End If
         End If
 
         Try
-            If upperLimit > 0 Then
+            If currentRow > 0 Then
 
-                While upperLimit <= lowerLimit
+                While currentRow <= lastRow
 
                     keyword = element.Children(1).InnerText
 
@@ -594,7 +591,7 @@ WMIerror:
 
                     element = element.NextSibling
                     totalKeywords += 1
-                    upperLimit += 1
+                    currentRow += 1
 
                 End While
             End If
@@ -609,28 +606,28 @@ WMIerror:
 
 
     Public Sub parseNext()
-        Dim upperLimit As Int32
+        Dim nextPos As Int32
 
-        Dim limit As String
-        Dim limitStart As String
-        Dim limitEnd As String
+        Dim pagingText As String
+        Dim lastRow As String
+        Dim totalRows As String
         Dim pos As Int32
 
-        limit = m_keywordscount.InnerText
+        pagingText = m_keywordscount.InnerText
 
         Static m_counter As Integer = 0
 
-        pos = limit.IndexOf(" - ")
+        pos = pagingText.IndexOf(" - ")
 
         If pos > -1 Then
             pos += 3
-            upperLimit = limit.IndexOf(" of ", pos)
-            If upperLimit > -1 Then
-                limitStart = limit.Substring(pos, upperLimit - pos)
-                upperLimit += 4
-                limitEnd = limit.Substring(upperLimit)
+            nextPos = pagingText.IndexOf(" of ", pos)
+            If nextPos > -1 Then
+                lastRow = pagingText.Substring(pos, nextPos - pos)
+                nextPos += 4
+                totalRows = pagingText.Substring(nextPos)
 
-                If Convert.ToInt32(limitStart) < Convert.ToInt32(limitEnd) Then
+                If Convert.ToInt32(lastRow) < Convert.ToInt32(totalRows) Then
                     Timer2.Enabled = True
 
                     m_imgLoading.Style = m_imgLoading.Style.Replace("DISPLAY: none;", "")
