@@ -10,19 +10,19 @@ Public Class Fields
         Get
             ' CR and LF are removed both when stored and when read, so "ab" + CRLF + "cd" is kept
             ' as "abcd".
-            Return st.Replace(Chr(13).ToString, "").Replace(Chr(10).ToString, "")
+            Return st.Replace(vbCr, "").Replace(vbLf, "")
         End Get
         Set(ByVal Value As String)
-            st = Value.Replace(Chr(13).ToString, "").Replace(Chr(10).ToString, "")
+            st = Value.Replace(vbCr, "").Replace(vbLf, "")
         End Set
     End Property
 
     Public Property EndValue() As String
         Get
-            Return ed.Replace(Chr(13).ToString, "").Replace(Chr(10).ToString, "")
+            Return ed.Replace(vbCr, "").Replace(vbLf, "")
         End Get
         Set(ByVal Value As String)
-            ed = Value.Replace(Chr(13).ToString, "").Replace(Chr(10).ToString, "")
+            ed = Value.Replace(vbCr, "").Replace(vbLf, "")
         End Set
     End Property
 

@@ -39,9 +39,7 @@ Public Class chat_form
             polls += 1
         Loop
         If myelement Is Nothing Then Return
-        Dim uname As HtmlElement = chat_document.GetElementById("uname")
         myelement.InvokeMember("click")
-        Return
 
     End Sub
 

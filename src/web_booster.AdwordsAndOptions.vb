@@ -152,8 +152,6 @@ Partial Public Class web_booster
             lk_adwords_login.Text = "Login to my Adwords account"
             btn_add.Enabled = False
             btn_crawl.Enabled = False
-            btn_crawl.Enabled = False
-            btn_add.Enabled = False
 
         Else
 

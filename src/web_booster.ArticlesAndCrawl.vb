@@ -41,10 +41,6 @@ Partial Public Class web_booster
             Dim urlIndexStart As Integer = curhtml.IndexOf("href=", 0)
             Dim httpIndex As Integer = curhtml.IndexOf("http://", 0)
             If urlIndexStart = -1 And httpIndex = -1 Then Exit Sub
-
-            If urlIndexStart = -1 And httpIndex = -1 Then
-                Exit Sub
-            End If
             Dim CurPosition As Integer
             If httpIndex = -1 Then
                 CurPosition = urlIndexStart + 5
@@ -150,7 +146,7 @@ Partial Public Class web_booster
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         ' Static keeps the page counter across ticks. It goes back to 1 whenever the result grid
         ' is empty.
-        Static cur_page As Object = 1
+        Static cur_page As Integer = 1
 
         If DataGridView5.Rows.Count = 0 Then
             cur_page = 1
@@ -442,9 +438,6 @@ Partial Public Class web_booster
     End Sub
 
     Private Sub Automateit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Automateit.Click
-        Dim input As System.Windows.Forms.HtmlElement
-
-        Dim i As Integer = 0
         publisher_id = tb_publisherid.Text
         ' The id must be exactly 16 characters after trimming. publisher_id keeps the untrimmed
         ' text.

@@ -111,7 +111,7 @@ g1:                 ProgressBar2.BringToFront()
 
                     For I As Integer = 0 To tabs_count - 1
                         Dim tabPage As TabPage
-                        tabPage = TabControl1.TabPages(CInt(I))
+                        tabPage = TabControl1.TabPages(I)
                         tabPage.Enabled = True
                     Next
                     lk_login.Text = "Log out"
@@ -156,7 +156,7 @@ g1:                 ProgressBar2.BringToFront()
 
             For I As Integer = 0 To tabs_count - 1
                 Dim tabPage As TabPage
-                tabPage = TabControl1.TabPages(CInt(I))
+                tabPage = TabControl1.TabPages(I)
                 tabPage.Enabled = False
                 If tabPage.Name = "tb_login" Or tabPage.Name = "tb_buy" Then tabPage.Enabled = True
             Next
@@ -194,7 +194,7 @@ g1:                 ProgressBar2.BringToFront()
         Dim tabs_count As Integer = TabControl1.TabCount
         For I As Integer = 0 To tabs_count - 1
             Dim tabPage As TabPage
-            tabPage = TabControl1.TabPages(CInt(I))
+            tabPage = TabControl1.TabPages(I)
             tabPage.Enabled = False
             If tabPage.Name = "tb_login" Or tabPage.Name = "tb_buy" Or tabPage.Name = "tb_help" Then tabPage.Enabled = True
             If tabPage.Name = "tb_keywords" Then tabPage.Visible = False
@@ -294,7 +294,6 @@ g1:                 ProgressBar2.BringToFront()
             Dim intCurPos As Integer = v_strKey.Length - intIndexA + 1
             strTempB.Append(Mid(v_strKey, intCurPos, 1))
         Next
-        Dim strTemp = strTempB.ToString
         Return strTempB.ToString
     End Function
     Public Function GetTable() As DataTable
@@ -403,7 +402,7 @@ g1:                 ProgressBar2.BringToFront()
         Dim str() As String = html.Split("#")
 
         Static download_index As Integer = 0
-        Static mystop As String = False
+        Static mystop As Boolean = False
         If btn_retrieve.Text = "Download Keywords Database" Then
             btn_retrieve.Text = "Stop Dwnloading"
             btn_retrieve.ForeColor = Color.Red
@@ -427,7 +426,7 @@ g1:                 ProgressBar2.BringToFront()
 
         For I As Integer = index To str.Length - 2 Step 3
             Application.DoEvents()
-            If Not CBool(mystop) Then
+            If Not mystop Then
                 download_index += 3
                 ' Only the name's last part is used, so the file stays in the database folder.
                 Dim file_name As String = Path.GetFileName(str(I).Replace("\", "/"))
@@ -437,7 +436,7 @@ g1:                 ProgressBar2.BringToFront()
                     html = GetPageHTML("http://license-server.example/database/" & str(I))
                     Application.DoEvents()
                     SW = New StreamWriter(Application.StartupPath + "\database\" & file_name)
-                    SW.Write(html.ToString)
+                    SW.Write(html)
                     SW.Close()
                     DataGridView1.Rows(rowIndex).Cells(0).Value = file_name
                     DataGridView1.Rows(rowIndex).Cells(1).Value = str(I + 1)
@@ -448,7 +447,7 @@ g1:                 ProgressBar2.BringToFront()
                 ProgressBar3.PerformStep()
             End If
         Next
-        If Not CBool(mystop) Then
+        If Not mystop Then
             lb_progress.Text = "Keywords Database is up to data"
             btn_retrieve.Text = "Download Keywords Database"
             btn_retrieve.ForeColor = Color.Black
