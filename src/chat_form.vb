@@ -44,7 +44,6 @@ Public Class chat_form
     End Sub
 
     Private Sub chat_document_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.HtmlElementEventArgs) Handles chat_document.Click
-        Dim el As HtmlElement = chat_document.GetElementFromPoint(e.ClientMousePosition)
 
     End Sub
 End Class

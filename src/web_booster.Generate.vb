@@ -11,8 +11,6 @@ Partial Public Class web_booster
             If stop_app = True Then
                 Exit Sub
             End If
-            Dim old_index As String = ""
-            Dim index As String = ""
             Dim file_content As String
             Dim j As Long
             'prepare folder and files
@@ -88,19 +86,13 @@ Partial Public Class web_booster
             Exit Sub
         ElseIf which_method = "Generate_pages" Then
             Dim j As Long
-            Dim old_keyword_letter As String = ""
-            Dim to_which_dir As String = ""
-            Dim old_index As String = ""
 
             Dim keyword As String = ""
             Dim keyword_file As Integer
             Dim keyword_folder As String
-            Dim html_footter As String
-            Dim html_index As String
+            Dim html_footer As String
             Dim Credit_update_req As String = "http://credits-server.example/update_credits.php"
-            Dim str_required_items As String = ""
             Dim rv As String = ""
-            Dim ue As String = ""
             Dim hash_password As String = ""
             Dim hash_EMail As String = ""
 
@@ -119,7 +111,6 @@ Partial Public Class web_booster
             Dim myStreamReader As New System.IO.StreamReader("templates\pages.tpl")
             Dim file_contents As String = ""
             Dim file_contents_template As String = ""
-            html_index = ""
             j = 0
 
             lb_message.Text = "Generating Pages ...."
@@ -200,10 +191,10 @@ Partial Public Class web_booster
                 File.Delete(Generated_Pages_Path & "\" & keyword_folder & "\" & PutDash(keyword) & ".htm")
                 FileOpen(keyword_file, Generated_Pages_Path & "\" & keyword_folder & "\" & PutDash(keyword) & ".htm", OpenMode.Binary)
                 '*******************************Generate_footer        
-                html_footter = ""
+                html_footer = ""
                 For i = 1 To 5
                     keyword_folder = aKeywords_letter(i)
-                    html_footter &= ("<li><a href=""../" & pre_folder & keyword_folder & "/" & PutDash(aKeywords(i)) & ".htm"">" & aKeywords(i) & "</a></li>" & vbCrLf)
+                    html_footer &= ("<li><a href=""../" & pre_folder & keyword_folder & "/" & PutDash(aKeywords(i)) & ".htm"">" & aKeywords(i) & "</a></li>" & vbCrLf)
                 Next
                 '********************************************Read the page template file
                 If page_file_Template = "" Then
@@ -215,7 +206,7 @@ Partial Public Class web_booster
                 End If
 
                 file_contents = page_file_Template
-                file_contents = file_contents.Replace("$$page_navigation$$", html_footter)
+                file_contents = file_contents.Replace("$$page_navigation$$", html_footer)
                 file_contents = file_contents.Replace("$$keyword$$", keyword)
                 file_contents = file_contents.Replace("$$publisher_id$$", publisher_id)
                 file_contents = file_contents.Replace("$$web_site$$", txt_siteurl.Text)
@@ -243,7 +234,6 @@ Partial Public Class web_booster
         Else
             Dim j As Long
             Dim old_index As String = ""
-            Dim index As String = ""
             Dim file_content As String
             Dim first_letter As String
             If stop_app = True Then

@@ -1,4 +1,4 @@
-Imports IrisSkin2
+Imports Sunisoft.IrisSkin
 Imports Microsoft.Win32
 Imports System.Management
 Imports System.Runtime.InteropServices
@@ -213,8 +213,6 @@ Partial Public Class web_booster
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim url_byprice As New System.Uri("http://www.keywordtools.example/moneybooster.html", UriKind.Absolute)
-        Dim url_main As New System.Uri("http://www.keywordtools.example/index.html", UriKind.Absolute)
         Static retrieve_counter As Int64 = 0
 
         retrieve_counter = retrieve_counter + 1
@@ -690,7 +688,6 @@ WMIerror:
     End Sub
 
     Private Sub cur_document_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.HtmlElementEventArgs) Handles cur_document.Click
-        Dim cur_element As HtmlElement = cur_document.GetElementFromPoint(e.ClientMousePosition)
 
     End Sub
 
