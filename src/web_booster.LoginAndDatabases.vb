@@ -213,15 +213,15 @@ g1:                 ProgressBar2.BringToFront()
 
             Dim sr As System.IO.StreamReader = System.IO.File.OpenText(F.FullName)
 
-            Dim X As Integer = 0
+            Dim keyword_count As Integer = 0
             While Not sr.ReadLine() Is Nothing
-                X += 1
+                keyword_count += 1
             End While
             sr.Close()
 
             Dim rowIndex As Integer = DataGridView1.Rows.Add()
             DataGridView1.Rows(rowIndex).Cells(0).Value = F.Name  'Database Name
-            DataGridView1.Rows(rowIndex).Cells(1).Value = X 'Number of keywords
+            DataGridView1.Rows(rowIndex).Cells(1).Value = keyword_count 'Number of keywords
             DataGridView1.Rows(rowIndex).Cells(2).Value = (CInt((F.Length) / 1024)).ToString + " k"
             DataGridView1.Rows(rowIndex).Cells(3).Value = "100"
             DataGridView1.Rows(rowIndex).Cells(4).Value = False

@@ -20,10 +20,10 @@ Partial Public Class web_booster
         ' connect_status is set True before the download, so it stays True only when the download
         ' succeeds. Any error jumps to ErrHandler.
         On Error GoTo ErrHandler
-        Dim x As New System.Net.WebClient
-        Dim y As New System.Text.UTF8Encoding()
+        Dim client As New System.Net.WebClient
+        Dim utf8 As New System.Text.UTF8Encoding()
         ' The bytes are always decoded as UTF-8, whatever charset the page declares.
-        Return y.GetString(x.DownloadData(URL))
+        Return utf8.GetString(client.DownloadData(URL))
 ErrHandler:
         Me.connect_status = False  '300709 
         ' On failure the Integer -1 becomes the String "-1", so callers should check
@@ -59,11 +59,11 @@ ErrHandler:
 
     End Function 'GetMd5Hash
     Private Sub Create_Index_Content(ByVal MyFileName As String, ByVal page_contents As String)
-        Dim x As Integer
-        x = FreeFile()
+        Dim file_number As Integer
+        file_number = FreeFile()
         ' Binary mode keeps an existing file's length, so an older page is removed first.
         File.Delete(MyFileName)
-        FileOpen(x, MyFileName, OpenMode.Binary)
+        FileOpen(file_number, MyFileName, OpenMode.Binary)
 
         Dim read_template As New IO.StreamReader("templates\sub_index.tpl")
 
@@ -99,8 +99,8 @@ ErrHandler:
         index_template = index_template.Replace("$$site_name$$", "Sample Site")
         index_template = index_template.Replace("$$web_site$$", "www.samplesite.example")
         ' Writes the text starting at byte position 1 of the file.
-        FilePut(x, index_template, 1L, False) '''Write a line of text.
-        FileClose(x)
+        FilePut(file_number, index_template, 1L, False) '''Write a line of text.
+        FileClose(file_number)
     End Sub
     Private Sub Populate_Array(ByRef StrArray() As String, ByVal fl As String)
 
